@@ -1,0 +1,2 @@
+Partial Class dstOutput
+End Class
