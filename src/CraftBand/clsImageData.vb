@@ -2,7 +2,7 @@ Namespace Global.CraftBand
 ''' <summary>1つの図の描画アイテム。描画はしない: 表示は呼び出し側のプログラムが行う</summary>
 Public Class clsImageData
 
-    Private _items As New List(Of clsImageItem)
+    Private ReadOnly _items As New List(Of clsImageItem)
 
     ''' <summary>保持しているアイテム</summary>
     Public ReadOnly Property ItemList As IReadOnlyList(Of clsImageItem)

@@ -3,7 +3,7 @@ Imports CraftBand.Tables
 Namespace Global.CraftBand
 Public Class clsSelectBasics
 
-    Private _rowバンドの種類 As dstMasterTables.tblバンドの種類Row
+    Private ReadOnly _rowバンドの種類 As dstMasterTables.tblバンドの種類Row
 
     ''' <summary>選択されたバンドの種類のレコードから作る</summary>
     Public Sub New(rowバンドの種類 As dstMasterTables.tblバンドの種類Row)

@@ -1,10 +1,9 @@
-Imports CraftBand.Tables
 Imports CraftBand.Tables.dstDataTables
 
 Namespace Global.CraftBand
 Public Class ctrAddParts
 
-    Private _table追加品 As tbl追加品DataTable
+    Private ReadOnly _table追加品 As tbl追加品DataTable
 
     ''' <summary>編集する追加品テーブルを受け取る</summary>
     Public Sub New(table追加品 As tbl追加品DataTable)
